@@ -9,6 +9,8 @@ Partial Friend Class form1
 		MyBase.Dispose(Disposing)
 	End Sub
     'Required by the Windows Form Designer
+	Private components As System.ComponentModel.IContainer
+	Public ToolTip1 As System.Windows.Forms.ToolTip
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
@@ -241,4 +243,10 @@ Partial Friend Class form1
 	Public WithEvents txtA As System.Windows.Forms.TextBox
 	Public WithEvents txtV As System.Windows.Forms.TextBox
 	Public WithEvents cmdInsult As System.Windows.Forms.Button
+	Public WithEvents txtN As System.Windows.Forms.TextBox
+	Public WithEvents Command1 As System.Windows.Forms.Button
+	Public WithEvents Label1 As System.Windows.Forms.Label
+	Public WithEvents Label2 As System.Windows.Forms.Label
+	Public WithEvents Label3 As System.Windows.Forms.Label
+	Public WithEvents Label4 As System.Windows.Forms.Label
 End Class

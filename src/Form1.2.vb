@@ -20,6 +20,8 @@ Partial Friend Class form1
 		InitializeComponent()
 	End Sub
 #Region "Upgrade Support "
+	Private Shared m_vb6FormDefInstance As form1
+	Private Shared m_InitializingDefInstance As Boolean
 	Public Shared Property DefInstance() As form1
 		Get
 			' A closed form is disposed, so asking for the default instance afterwards builds a
@@ -40,6 +42,11 @@ Partial Friend Class form1
 
     Dim out As String
     Dim art As String
+
+    <STAThread()> _
+    Public Shared Sub Main()
+        Application.Run(New form1())
+    End Sub
 
     Private Sub cmdInsult_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdInsult.Click
 

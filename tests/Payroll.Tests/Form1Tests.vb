@@ -1,0 +1,39 @@
+Imports Xunit
+
+Public Class Form1Tests
+    Private Shared Function CalculatePay(hours As String, rate As String) As Form1
+        Dim form As New Form1()
+        form.Show()
+        form.txth.Text = hours
+        form.txtr.Text = rate
+        form.Command1.PerformClick()
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub HoursPastFortyPayTimeAndAHalf()
+        Using form As Form1 = CalculatePay("45", "10")
+            Assert.Equal({"475", "95", "380"}, {form.txtg.Text, form.txtt.Text, form.txtn.Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FortyHoursOrFewerPayTheRate()
+        Using form As Form1 = CalculatePay("30", "12")
+            Assert.Equal({"360", "72", "288"}, {form.txtg.Text, form.txtt.Text, form.txtn.Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EnteringHoursOrRateClearsTheResults()
+        Using form As Form1 = CalculatePay("45", "10")
+            For Each box As TextBox In {form.txtr, form.txth}
+                form.Command1.Focus()
+                form.Command1.PerformClick()
+                Assert.Equal("475", form.txtg.Text)
+                box.Focus()
+                Assert.Equal({"", "", ""}, {form.txtg.Text, form.txtt.Text, form.txtn.Text})
+            Next
+        End Using
+    End Sub
+End Class
