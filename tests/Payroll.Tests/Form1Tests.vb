@@ -10,17 +10,12 @@ Public Class Form1Tests
         Return form
     End Function
 
-    <Fact>
-    Public Sub HoursPastFortyPayTimeAndAHalf()
-        Using form As Form1 = CalculatePay("45", "10")
-            Assert.Equal({"475", "95", "380"}, {form.txtg.Text, form.txtt.Text, form.txtn.Text})
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub FortyHoursOrFewerPayTheRate()
-        Using form As Form1 = CalculatePay("30", "12")
-            Assert.Equal({"360", "72", "288"}, {form.txtg.Text, form.txtt.Text, form.txtn.Text})
+    <Theory>
+    <InlineData("45", "10", "475", "95", "380")>
+    <InlineData("30", "12", "360", "72", "288")>
+    Public Sub HoursPastFortyPayTimeAndAHalfAndTaxIsTwentyPercent(hours As String, rate As String, gross As String, tax As String, net As String)
+        Using form As Form1 = CalculatePay(hours, rate)
+            Assert.Equal({gross, tax, net}, {form.txtg.Text, form.txtt.Text, form.txtn.Text})
         End Using
     End Sub
 
