@@ -47,7 +47,8 @@ Friend Class Form1
 
 
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-        ' Option Strict Off lets the text convert implicitly to Single.
+        ' Empty or non-numeric Hours or Rate leaves the results empty; Option Strict Off lets numeric text convert implicitly to Single.
+        If Not IsNumeric(txtr.Text) Or Not IsNumeric(txth.Text) Then Exit Sub
         r = txtr.Text
         h = txth.Text
         If h > 40 Then

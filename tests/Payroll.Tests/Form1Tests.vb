@@ -19,6 +19,15 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Theory>
+    <InlineData("", "10")>
+    <InlineData("45", "abc")>
+    Public Sub EmptyOrNonNumericHoursOrRateLeavesTheResultsEmpty(hours As String, rate As String)
+        Using form As Form1 = CalculatePay(hours, rate)
+            Assert.Equal({"", "", ""}, {form.txtg.Text, form.txtt.Text, form.txtn.Text})
+        End Using
+    End Sub
+
     <Fact>
     Public Sub EnteringHoursOrRateClearsTheResults()
         Using form As Form1 = CalculatePay("45", "10")
