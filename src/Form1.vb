@@ -68,18 +68,14 @@ Friend Class Form1
     End Sub
 
     Private Sub txth_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txth.Enter
-        With Me
-            txtg.Text = ""
-            txtt.Text = ""
-            txtn.Text = ""
-        End With
+        txtg.Text = ""
+        txtt.Text = ""
+        txtn.Text = ""
     End Sub
 
     Private Sub txtr_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtr.Enter
-        With Me
-            txtg.Text = ""
-            txtt.Text = ""
-            txtn.Text = ""
-        End With
+        txtg.Text = ""
+        txtt.Text = ""
+        txtn.Text = ""
     End Sub
 End Class
