@@ -38,7 +38,7 @@ Friend Class Form1
 			m_vb6FormDefInstance = Value
 		End Set
 	End Property
-	Dim r, h, t, g, n, o As Single
+	Dim rate, hours, tax, gross, net, overtime As Single
 
     <STAThread()> _
     Public Shared Sub Main()
@@ -49,22 +49,22 @@ Friend Class Form1
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         ' Empty or non-numeric Hours or Rate leaves the results empty; Option Strict Off lets numeric text convert implicitly to Single.
         If Not IsNumeric(txtr.Text) Or Not IsNumeric(txth.Text) Then Exit Sub
-        r = txtr.Text
-        h = txth.Text
-        If h > 40 Then
+        rate = txtr.Text
+        hours = txth.Text
+        If hours > 40 Then
             ' Overtime pays 1.5 times the rate for hours past 40; for 45 hours at 10, overtime is
             ' 75 and gross is 475.
-            o = 1.5 * (h - 40) * r
-            g = o + 40 * r
+            overtime = 1.5 * (hours - 40) * rate
+            gross = overtime + 40 * rate
         Else
-            g = h * r
+            gross = hours * rate
         End If
         ' Tax is a flat 20% of gross, so a gross of 475 gives 95 tax and 380 net.
-        t = 0.2 * g
-        n = g - t
-        txtg.Text = g
-        txtt.Text = t
-        txtn.Text = n
+        tax = 0.2 * gross
+        net = gross - tax
+        txtg.Text = gross
+        txtt.Text = tax
+        txtn.Text = net
     End Sub
 
     Private Sub txth_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txth.Enter
