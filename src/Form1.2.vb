@@ -40,7 +40,6 @@ Partial Friend Class form1
 	End Property
 #End Region 
 
-    Dim out As String
     Dim art As String
 
     <STAThread()> _
@@ -59,8 +58,7 @@ Partial Friend Class form1
 
         ' Verb "kick", adjective "ugly", noun "toad" gives "How would you like to kick an ugly
         ' toad?"
-        out = "How would you like to " & txtV.Text & " " & art & " " & txtA.Text & " " & txtN.Text & "?"
-        txtOut.Text = out
+        txtOut.Text = "How would you like to " & txtV.Text & " " & art & " " & txtA.Text & " " & txtN.Text & "?"
     End Sub
 
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
